@@ -1,0 +1,57 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ImgMenu As ToolStrip
+    Friend WithEvents ImgMenu_Combinator_Run1 As ToolStripButton
+    Friend WithEvents ImgMenu_Project_Clear As ToolStripButton
+    Friend WithEvents StatusBar As StatusStrip
+    Friend WithEvents ToolStripStatusLabel As ToolStripStatusLabel
+    Friend WithEvents MainMenu As MenuStrip
+    Friend WithEvents Menu_Source As ToolStripMenuItem
+    Friend WithEvents Menu_Source_ClearEmpty As ToolStripMenuItem
+    Friend WithEvents Menu_Source_Lowercase As ToolStripMenuItem
+    Friend WithEvents Menu_Source_ClearDouble As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Help As ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Options As ToolStripButton
+    Friend WithEvents Menu_Source_Clear As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripSeparator
+    Friend WithEvents Menu_Source_Copy As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripSeparator
+    Friend WithEvents Menu_Cities As ToolStripMenuItem
+    Friend WithEvents Menu_Cities_Cities As ToolStripMenuItem
+    Friend WithEvents Menu_Options As ToolStripMenuItem
+    Friend WithEvents Menu_Options_Options As ToolStripMenuItem
+    Friend WithEvents Menu_Views As ToolStripMenuItem
+    Friend WithEvents Menu_Views_Template As ToolStripMenuItem
+    Friend WithEvents Menu_Views_Source As ToolStripMenuItem
+    Friend WithEvents ImgMenu_Combinator_Run2 As ToolStripButton
+    Friend WithEvents ToolStripProgressBar As ToolStripProgressBar
+    Friend WithEvents Menu_Template As ToolStripMenuItem
+    Friend WithEvents Menu_Combinator_Run1 As ToolStripMenuItem
+    Friend WithEvents Menu_Combinator_Run2 As ToolStripMenuItem
+    Friend WithEvents Menu_Combinator_Run4 As ToolStripMenuItem
+    Friend WithEvents ImgMenu_Combinator_Run4 As ToolStripButton
+    Friend WithEvents ImgMenu_Combinator_Run3 As ToolStripButton
+    Friend WithEvents Menu_Combinator_Run3 As ToolStripMenuItem
+    Friend WithEvents Menu_Source_Undo As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripSeparator
+    Friend WithEvents Menu_Help As ToolStripMenuItem
+    Friend WithEvents Menu_Help_Index As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripSeparator
+    Friend WithEvents Menu_Help_About As ToolStripMenuItem
+    Friend WithEvents PanelSource As Panel
+    Friend WithEvents PanelTemplate As Panel
+    Friend WithEvents PanelResult As Panel
+    Friend WithEvents PanelMenu_Result As ToolStrip
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Result_Lowercase As ToolStripButton
+    Friend WithEvents ImgMenu_Result_Sort As ToolStripButton
+    Friend WithEvents ImgMenu_Result_ClearDouble As ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+End Class

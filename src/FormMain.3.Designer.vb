@@ -1,0 +1,56 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ImgMenu_Result_Undo As ToolStripButton
+    Friend WithEvents PanelMenu_Source As ToolStrip
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
+    Friend WithEvents ImgMenu_Source_AddToTemplate As ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Source_Copy As ToolStripButton
+    Friend WithEvents ImgMenu_Source_Save As ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Source_Lowercase As ToolStripButton
+    Friend WithEvents ImgMenu_Source_Sort As ToolStripButton
+    Friend WithEvents ImgMenu_Source_ClearTags As ToolStripButton
+    Friend WithEvents ImgMenu_Source_Undo As ToolStripButton
+    Friend WithEvents PanelMenu_Template As ToolStrip
+    Friend WithEvents ToolStripLabel3 As ToolStripLabel
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_AddToFilter As ToolStripButton
+    Friend WithEvents ToolStripSeparator16 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_Open As ToolStripButton
+    Friend WithEvents ToolStripSeparator17 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_Lowercase As ToolStripButton
+    Friend WithEvents ImgMenu_Template_Sort As ToolStripButton
+    Friend WithEvents ImgMenu_Template_ClearDouble As ToolStripButton
+    Friend WithEvents ToolStripSeparator18 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_Undo As ToolStripButton
+    Friend WithEvents PanelFilter As Panel
+    Friend WithEvents PanelMenu_Filter As ToolStrip
+    Friend WithEvents ToolStripLabel4 As ToolStripLabel
+    Friend WithEvents ToolStripSeparator19 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator21 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Filter_Lowercase As ToolStripButton
+    Friend WithEvents ImgMenu_Filter_Sort As ToolStripButton
+    Friend WithEvents ImgMenu_Filter_ClearDouble As ToolStripButton
+    Friend WithEvents ToolStripSeparator22 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Filter_Undo As ToolStripButton
+    Friend WithEvents ImgMenu_Cities As ToolStripButton
+    Friend WithEvents ImgMenu_Source_Open As ToolStripButton
+    Friend WithEvents ImgMenu_Template_Save As ToolStripButton
+    Friend WithEvents ImgMenu_Result_Save As ToolStripButton
+    Friend WithEvents ImgMenu_Result_Open As ToolStripButton
+    Friend WithEvents Menu_Project As ToolStripMenuItem
+    Friend WithEvents Menu_Project_New As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripSeparator
+    Friend WithEvents Menu_Project_Open As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripSeparator
+    Friend WithEvents Menu_Project_Save As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripSeparator
+    Friend WithEvents Menu_Project_Exit As ToolStripMenuItem
+    Friend WithEvents Menu_Source_Sort As ToolStripMenuItem
+    Friend WithEvents Menu_Views_Filter As ToolStripMenuItem
+    Friend WithEvents Menu_Views_Result As ToolStripMenuItem
+    Friend WithEvents Menu_Source_ClearTags As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As ToolStripSeparator
+End Class

@@ -1,0 +1,53 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Source_AddToFilter As ToolStripMenuItem
+    Friend WithEvents Menu_Source_AddToTemplate As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents Menu_Source_Open As ToolStripMenuItem
+    Friend WithEvents Menu_Source_Save As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As ToolStripSeparator
+    Friend WithEvents Menu_Template_Undo As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As ToolStripSeparator
+    Friend WithEvents Menu_Template_AddToFilter As ToolStripMenuItem
+    Friend WithEvents Menu_Template_AddToSource As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem10 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem12 As ToolStripSeparator
+    Friend WithEvents Menu_Template_AddEnd As ToolStripMenuItem
+    Friend WithEvents Menu_Template_AddBegin As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As ToolStripSeparator
+    Friend WithEvents Menu_Project_Clear As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Save As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Open As ToolStripMenuItem
+    Friend WithEvents ImgMenu_Source_ClearEmpty As ToolStripButton
+    Friend WithEvents ImgMenu_Template_ClearEmpty As ToolStripButton
+    Friend WithEvents ImgMenu_Result_ClearEmpty As ToolStripButton
+    Friend WithEvents ImgMenu_Filter_ClearEmpty As ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents Menu_Template_ClearEmpty As ToolStripMenuItem
+    Friend WithEvents Menu_Template_ClearDouble As ToolStripMenuItem
+    Friend WithEvents Menu_Template_ClearTags As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Lowercase As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Sort As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator20 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_AddToSource As ToolStripButton
+    Friend WithEvents ImgMenu_Template_Copy As ToolStripButton
+    Friend WithEvents ImgMenu_Result_AddToSource As ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Result_Copy As ToolStripButton
+    Friend WithEvents ImgMenu_Filter_Copy As ToolStripButton
+    Friend WithEvents ToolStripSeparator23 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Filter_Save As ToolStripButton
+    Friend WithEvents ImgMenu_Filter_Open As ToolStripButton
+    Friend WithEvents ToolStripSeparator25 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Source_Clear As ToolStripButton
+    Friend WithEvents ImgMenu_Source_ClearDouble As ToolStripButton
+    Friend WithEvents ToolStripSeparator26 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator27 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem14 As ToolStripSeparator
+    Friend WithEvents Menu_Views_ImgMenu As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Clear As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As ToolStripSeparator
+End Class

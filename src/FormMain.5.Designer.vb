@@ -1,0 +1,52 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Menu_Template_Copy As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As ToolStripSeparator
+    Friend WithEvents Menu_Filter As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_Clear As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As ToolStripSeparator
+    Friend WithEvents Menu_Filter_Copy As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents Menu_Filter_Undo As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As ToolStripSeparator
+    Friend WithEvents Menu_Filter_ClearEmpty As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_ClearDouble As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_ClearTags As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_Lowercase As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_Sort As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As ToolStripSeparator
+    Friend WithEvents Menu_Filter_Save As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_Open As ToolStripMenuItem
+    Friend WithEvents Menu_Result As ToolStripMenuItem
+    Friend WithEvents Menu_Result_Clear As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator34 As ToolStripSeparator
+    Friend WithEvents Menu_Result_Copy As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator35 As ToolStripSeparator
+    Friend WithEvents Menu_Result_Undo As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator36 As ToolStripSeparator
+    Friend WithEvents Menu_Result_AddToSource As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator37 As ToolStripSeparator
+    Friend WithEvents Menu_Result_ClearEmpty As ToolStripMenuItem
+    Friend WithEvents Menu_Result_ClearDouble As ToolStripMenuItem
+    Friend WithEvents Menu_Result_ClearTags As ToolStripMenuItem
+    Friend WithEvents Menu_Result_Lowercase As ToolStripMenuItem
+    Friend WithEvents Menu_Result_Sort As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator39 As ToolStripSeparator
+    Friend WithEvents Menu_Result_Save As ToolStripMenuItem
+    Friend WithEvents Menu_Result_Open As ToolStripMenuItem
+    Friend WithEvents Menu_Result_AddToTemplate As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Template_Clear As ToolStripButton
+    Friend WithEvents ToolStripSeparator30 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Filter_Clear As ToolStripButton
+    Friend WithEvents Menu_Source_Paste As ToolStripMenuItem
+    Friend WithEvents Menu_Template_Paste As ToolStripMenuItem
+    Friend WithEvents Menu_Filter_Paste As ToolStripMenuItem
+    Friend WithEvents Menu_Result_Paste As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As ToolStripSeparator
+    Friend WithEvents ImgMenu_Result_Clear As ToolStripButton
+    Friend WithEvents ImgMenu_Source_Paste As ToolStripButton
+    Friend WithEvents ImgMenu_Template_Paste As ToolStripButton
+    Friend WithEvents ImgMenu_Result_Paste As ToolStripButton
+End Class

@@ -1,0 +1,10 @@
+Module ModuleMain
+
+    ''' <summary>
+    ''' Module members are shared, so the whole program uses this one Options instance.
+    ''' </summary>
+    Public opt As New Keywords.Options()
+
+    Sub Main()
+    End Sub
+End Module
