@@ -55,8 +55,8 @@ Partial Public Class FormMain
         Dim Counter1, Counter2 As Long
         Dim template_found As Boolean
         Dim temp_result_string(-1) As String
-        templates = Split(TemplateList.Text, vbCrLf)
-        source_sentence = Split(SourceList.Text, vbCrLf)
+        templates = TemplateList.Lines
+        source_sentence = SourceList.Lines
         ToolStripProgressBar.Value = 0
         ToolStripStatusLabel.Text = "Шаблонизация..."
         ToolStripProgressBar.Maximum = source_sentence.Count * templates.Count
@@ -251,6 +251,23 @@ Partial Public Class FormMain
     End Sub
 
 
+    Private Sub FormMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The next start opens where this one ends; a window closed while minimized opens normal.
+        opt.form_WindowState = If(WindowState = FormWindowState.Minimized, FormWindowState.Normal, WindowState)
+        Dim normal_bounds As Rectangle = If(WindowState = FormWindowState.Normal, Bounds, RestoreBounds)
+        opt.form_Left = normal_bounds.Left
+        opt.form_Top = normal_bounds.Top
+        opt.form_Width = normal_bounds.Width
+        opt.form_Height = normal_bounds.Height
+        opt.Options_save()
+    End Sub
+
+    ' Every change of a list is written to the file that FormMain_Load restores it from.
+    Private Sub SourceList_TextChanged(sender As Object, e As EventArgs) Handles SourceList.TextChanged, TemplateList.TextChanged, FilterList.TextChanged, ResultList.TextChanged
+        File.WriteAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\" + Application.CompanyName + "\" + Application.ProductName + "\" + sender.name + ".txt", sender.Text, System.Text.Encoding.UTF8)
+    End Sub
+
+
     'контекстные меню
     Private Sub ToolStripMenuTemplates1_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run1.Click, Menu_Combinator_Run1.Click
         Templaterisation(1)
@@ -330,8 +347,12 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub Menu_Source_Copy_Click(sender As Object, e As EventArgs) Handles Menu_Source_Copy.Click, ImgMenu_Source_Copy.Click, ImgMenu_Template_Copy.Click, ImgMenu_Result_Copy.Click, ImgMenu_Filter_Copy.Click, Menu_Template_Copy.Click, Menu_Filter_Copy.Click, Menu_Result_Copy.Click
-        ' Clipboard.SetText throws when the list is empty.
-        Clipboard.SetText(Texts(sender.tag).Text)
+        ' Clipboard.SetText refuses an empty string, so copying an empty list empties the clipboard.
+        If Texts(sender.tag).Text = "" Then
+            Clipboard.Clear()
+        Else
+            Clipboard.SetText(Texts(sender.tag).Text)
+        End If
     End Sub
 
     Private Sub Menu_Source_Paste_Click(sender As Object, e As EventArgs) Handles Menu_Source_Paste.Click, Menu_Template_Paste.Click, Menu_Filter_Paste.Click, Menu_Result_Paste.Click, ImgMenu_Source_Paste.Click, ImgMenu_Template_Paste.Click, ImgMenu_Result_Paste.Click, ImgMenu_Filter_Paste.Click
@@ -355,6 +376,132 @@ Partial Public Class FormMain
 
     Private Sub Menu_Source_ClearTags_Click(sender As Object, e As EventArgs) Handles ImgMenu_Source_ClearTags.Click, Menu_Source_ClearTags.Click, Menu_Template_ClearTags.Click, Menu_Filter_ClearTags.Click, Menu_Result_ClearTags.Click, ImgMenu_Template_ClearTags.Click, ImgMenu_Result_ClearTags.Click, ImgMenu_Filter_ClearTags.Click
         ClearTags(Texts(sender.tag))
+    End Sub
+
+    Private Sub Menu_Source_Lowercase_Click(sender As Object, e As EventArgs) Handles Menu_Source_Lowercase.Click, Menu_Template_Lowercase.Click, Menu_Filter_Lowercase.Click, Menu_Result_Lowercase.Click, ImgMenu_Source_Lowercase.Click, ImgMenu_Template_Lowercase.Click, ImgMenu_Filter_Lowercase.Click, ImgMenu_Result_Lowercase.Click
+        Texts(sender.tag).Text = Texts(sender.tag).Text.ToLower
+    End Sub
+
+    Private Sub Menu_Source_Sort_Click(sender As Object, e As EventArgs) Handles Menu_Source_Sort.Click, Menu_Template_Sort.Click, Menu_Filter_Sort.Click, Menu_Result_Sort.Click, ImgMenu_Source_Sort.Click, ImgMenu_Template_Sort.Click, ImgMenu_Filter_Sort.Click, ImgMenu_Result_Sort.Click
+        SortList(Texts(sender.tag))
+    End Sub
+
+    Private Sub Menu_Template_AddToSource_Click(sender As Object, e As EventArgs) Handles Menu_Template_AddToSource.Click, ImgMenu_Template_AddToSource.Click, Menu_Result_AddToSource.Click, ImgMenu_Result_AddToSource.Click
+        AddToList(Texts(sender.tag), SourceList)
+    End Sub
+
+    Private Sub Menu_Source_AddToTemplate_Click(sender As Object, e As EventArgs) Handles Menu_Source_AddToTemplate.Click, ImgMenu_Source_AddToTemplate.Click, Menu_Result_AddToTemplate.Click, ImgMenu_Result_AddToTemplate.Click
+        AddToList(Texts(sender.tag), TemplateList)
+    End Sub
+
+    Private Sub Menu_Source_AddToFilter_Click(sender As Object, e As EventArgs) Handles Menu_Source_AddToFilter.Click, ImgMenu_Source_AddToFilter.Click, Menu_Template_AddToFilter.Click, ImgMenu_Template_AddToFilter.Click
+        AddToList(Texts(sender.tag), FilterList)
+    End Sub
+
+    Private Sub Menu_Source_Open_Click(sender As Object, e As EventArgs) Handles Menu_Source_Open.Click, ImgMenu_Source_Open.Click, Menu_Template_Open.Click, ImgMenu_Template_Open.Click, Menu_Filter_Open.Click, ImgMenu_Filter_Open.Click, Menu_Result_Open.Click, ImgMenu_Result_Open.Click
+        Using dialog As New OpenFileDialog With {.Filter = FileExt(sender.tag) + "Все файлы (*.*)|*.*"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then OpenList(sender.tag, dialog.FileName)
+        End Using
+    End Sub
+
+    Private Sub Menu_Source_Save_Click(sender As Object, e As EventArgs) Handles Menu_Source_Save.Click, ImgMenu_Source_Save.Click, Menu_Template_Save.Click, ImgMenu_Template_Save.Click, Menu_Filter_Save.Click, ImgMenu_Filter_Save.Click, Menu_Result_Save.Click, ImgMenu_Result_Save.Click
+        Using dialog As New SaveFileDialog With {.Filter = FileExt(sender.tag) + "Все файлы (*.*)|*.*", .FileName = Texts_Path(sender.tag)}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then SaveList(sender.tag, dialog.FileName)
+        End Using
+    End Sub
+
+    Private Sub Menu_Source_DecodeHTML_Click(sender As Object, e As EventArgs) Handles Menu_Source_DecodeHTML.Click
+        SourceList.Text = HttpUtility.HtmlDecode(SourceList.Text)
+    End Sub
+
+    Private Sub Menu_Source_CodeHTML_Click(sender As Object, e As EventArgs) Handles Menu_Source_CodeHTML.Click
+        SourceList.Text = HttpUtility.HtmlEncode(SourceList.Text)
+    End Sub
+
+
+    '======================================================
+    '     Г Л А В Н О Е   М Е Н Ю
+    '======================================================
+    Private Sub Menu_Project_New_Click(sender As Object, e As EventArgs) Handles Menu_Project_New.Click
+        ' A new project also forgets the file of each list.
+        For index = 0 To Texts.Length - 1
+            Texts(index).Text = ""
+            Texts_Path(index) = ""
+            Status_Label(index).text = ""
+        Next
+    End Sub
+
+    Private Sub Menu_Project_Clear_Click(sender As Object, e As EventArgs) Handles Menu_Project_Clear.Click, ImgMenu_Project_Clear.Click
+        For Each text_box In Texts
+            text_box.Text = ""
+        Next
+    End Sub
+
+    Private Sub Menu_Project_Exit_Click(sender As Object, e As EventArgs) Handles Menu_Project_Exit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Menu_Options_Options_Click(sender As Object, e As EventArgs) Handles Menu_Options_Options.Click, ImgMenu_Options.Click
+        Using dialog As New FormOptions
+            dialog.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub Menu_Views_Source_Click(sender As Object, e As EventArgs) Handles Menu_Views_Source.Click, Menu_Views_Template.Click, Menu_Views_Filter.Click, Menu_Views_Result.Click
+        ' Each item's Tag holds the index of its panel.
+        sender.Checked = Not sender.Checked
+        Panels(sender.tag).Visible = sender.Checked
+        Panels_Resize()
+    End Sub
+
+    Private Sub Menu_Views_ImgMenu_Click(sender As Object, e As EventArgs) Handles Menu_Views_ImgMenu.Click
+        Menu_Views_ImgMenu.Checked = Not Menu_Views_ImgMenu.Checked
+        ImgMenu.Visible = Menu_Views_ImgMenu.Checked
+        Panels_Resize()
+    End Sub
+
+
+    '======================================================
+    '     С П И С К И
+    '======================================================
+    ' The helpers read a pane through Lines, so that lines typed with LF split as well as CR LF
+    ' ones, and join what they keep with vbCrLf.
+    Private Sub ClearEmpty(text_box As TextBox)
+        text_box.Text = Join(text_box.Lines.Where(Function(x) Trim(x) <> "").ToArray(), vbCrLf)
+    End Sub
+
+    ' The first of each repeated line keeps its place.
+    Private Sub ClearDouble(text_box As TextBox)
+        text_box.Text = Join(text_box.Lines.Distinct().ToArray(), vbCrLf)
+    End Sub
+
+    Private Sub SortList(text_box As TextBox)
+        Dim lines As String() = text_box.Lines
+        Array.Sort(lines)
+        text_box.Text = Join(lines, vbCrLf)
+    End Sub
+
+    Private Sub ClearTags(text_box As TextBox)
+        text_box.Text = Join(text_box.Lines.Select(Function(x) RegularExpressions.Regex.Replace(x, "<[^>]*>", "")).ToArray(), vbCrLf)
+    End Sub
+
+    ' The lines go after what the target pane holds, starting on a line of their own.
+    Private Sub AddToList(from_box As TextBox, to_box As TextBox)
+        Dim separator As String = If(to_box.Text = "" Or to_box.Text.EndsWith(vbLf), "", vbCrLf)
+        to_box.Text = to_box.Text + separator + Join(from_box.Lines, vbCrLf)
+    End Sub
+
+    ' Opening and saving keep the file's path for the pane and show it in the pane's status label.
+    Private Sub OpenList(index As Integer, path As String)
+        Texts(index).Text = File.ReadAllText(path, Encoding.UTF8)
+        Texts_Path(index) = path
+        Status_Label(index).Text = path
+    End Sub
+
+    Private Sub SaveList(index As Integer, path As String)
+        File.WriteAllText(path, Texts(index).Text, Encoding.UTF8)
+        Texts_Path(index) = path
+        Status_Label(index).Text = path
     End Sub
 
 End Class

@@ -1950,6 +1950,7 @@ Partial Class FormMain
         Me.ImgMenu_Filter_ClearEmpty.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ImgMenu_Filter_ClearEmpty.Name = "ImgMenu_Filter_ClearEmpty"
         Me.ImgMenu_Filter_ClearEmpty.Size = New System.Drawing.Size(28, 28)
+        Me.ImgMenu_Filter_ClearEmpty.Tag = "2"
         Me.ImgMenu_Filter_ClearEmpty.Text = "Удалить пустые строки"
         '
         'ImgMenu_Filter_ClearDouble
@@ -1959,6 +1960,7 @@ Partial Class FormMain
         Me.ImgMenu_Filter_ClearDouble.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ImgMenu_Filter_ClearDouble.Name = "ImgMenu_Filter_ClearDouble"
         Me.ImgMenu_Filter_ClearDouble.Size = New System.Drawing.Size(28, 28)
+        Me.ImgMenu_Filter_ClearDouble.Tag = "2"
         Me.ImgMenu_Filter_ClearDouble.Text = "Удалить дубликаты"
         '
         'ImgMenu_Filter_ClearTags
@@ -1983,6 +1985,7 @@ Partial Class FormMain
         Me.ImgMenu_Filter_Undo.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ImgMenu_Filter_Undo.Name = "ImgMenu_Filter_Undo"
         Me.ImgMenu_Filter_Undo.Size = New System.Drawing.Size(28, 28)
+        Me.ImgMenu_Filter_Undo.Tag = "2"
         Me.ImgMenu_Filter_Undo.Text = "Отмена"
         '
         'ToolStripSeparator26

@@ -6,5 +6,6 @@ Module ModuleMain
     Public opt As New Keywords.Options()
 
     Sub Main()
+        Application.Run(New FormMain())
     End Sub
 End Module
