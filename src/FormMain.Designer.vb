@@ -940,7 +940,7 @@ Partial Class FormMain
         Me.Menu_Result_AddToTemplate.Name = "Menu_Result_AddToTemplate"
         Me.Menu_Result_AddToTemplate.Size = New System.Drawing.Size(201, 22)
         Me.Menu_Result_AddToTemplate.Tag = "3"
-        Me.Menu_Result_AddToTemplate.Text = "Добавить в источник"
+        Me.Menu_Result_AddToTemplate.Text = "Добавить в шаблон"
         '
         'ToolStripSeparator37
         '
@@ -1220,7 +1220,7 @@ Partial Class FormMain
         Me.ImgMenu_Source_AddToFilter.Name = "ImgMenu_Source_AddToFilter"
         Me.ImgMenu_Source_AddToFilter.Size = New System.Drawing.Size(28, 28)
         Me.ImgMenu_Source_AddToFilter.Tag = "0"
-        Me.ImgMenu_Source_AddToFilter.Text = "Добавить в шаблон"
+        Me.ImgMenu_Source_AddToFilter.Text = "Добавить в фильтр"
         '
         'ToolStripSeparator25
         '
