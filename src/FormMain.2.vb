@@ -16,6 +16,7 @@ Partial Public Class FormMain
     Dim Resizers(3) As Object
     Dim FileExt() As String = {"Источники (*.keywords_s)|*.keywords_s|", "Шаблоны (*.keywords_t)|*.keywords_t|", "Фильтры (*.keywords_f)|*.keywords_f|", "Результаты (*.keywords_r)|*.keywords_r|"}
     Dim Texts_Path(3) As String
+    Dim Templaterisation_running As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -36,8 +37,13 @@ Partial Public Class FormMain
             Return Replace(Replace(Trim(source_text.ToLower), """", ""), "*", "") = Replace(Replace(Trim(template_text.ToLower), """", ""), "*", "")
         Else
             ' Quotes are stripped from the pattern but its "*" stays, and Like also treats "?",
-            ' "#" and "[ ]" in a template as pattern characters.
-            Return Replace(Replace(Trim(source_text.ToLower), """", ""), "*", "") Like (wildcard + Replace(Trim(template_text.ToLower), """", "") + wildcard)
+            ' "#" and "[ ]" in a template as pattern characters; a word with an unbalanced "[" is no
+            ' valid pattern and matches nothing.
+            Try
+                Return Replace(Replace(Trim(source_text.ToLower), """", ""), "*", "") Like (wildcard + Replace(Trim(template_text.ToLower), """", "") + wildcard)
+            Catch ex As ArgumentException
+                Return False
+            End Try
         End If
     End Function
 
@@ -55,6 +61,10 @@ Partial Public Class FormMain
         Dim Counter1, Counter2 As Long
         Dim template_found As Boolean
         Dim temp_result_string(-1) As String
+        ' A Комбинатор click that DoEvents handles while a run goes on is ignored: this run would
+        ' overwrite the nested run's result when it ends.
+        If Templaterisation_running Then Return
+        Templaterisation_running = True
         templates = TemplateList.Lines
         source_sentence = SourceList.Lines
         ToolStripProgressBar.Value = 0
@@ -149,14 +159,15 @@ Partial Public Class FormMain
                         End If
                     End If
                     Counter1 = Counter1 + 1
-                    ToolStripProgressBar.Maximum = Counter2 * templates.Count + Counter1
+                    ToolStripProgressBar.Value = Counter2 * templates.Count + Counter1
                     ' Lets the window repaint and handle input between templates, so menu clicks
                     ' can be processed while this loop runs.
                     Application.DoEvents()
                 Next
             End If
             Counter2 = Counter2 + 1
-            ToolStripProgressBar.Maximum = Counter2 * templates.Count + Counter1
+            Counter1 = 0
+            ToolStripProgressBar.Value = Counter2 * templates.Count + Counter1
             Application.DoEvents()
         Next
         ' Replaces whatever the result list held before.
@@ -170,6 +181,7 @@ Partial Public Class FormMain
         If opt.afterTemplationDeleteEmpty = True Then ClearEmpty(Texts(3))
         If opt.afterTemplationSort = True Then SortList(Texts(3))
         If opt.afterTemplationLowercase = True Then Texts(3).Text = Texts(3).Text.ToLower
+        Templaterisation_running = False
 
     End Sub
 
