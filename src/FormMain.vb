@@ -281,23 +281,23 @@ Partial Public Class FormMain
 
 
     'контекстные меню
-    Private Sub ToolStripMenuTemplates1_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run1.Click, Menu_Combinator_Run1.Click
+    Private Sub Menu_Combinator_Run1_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run1.Click, Menu_Combinator_Run1.Click
         Templaterisation(1)
     End Sub
 
-    Private Sub ToolStripMenuTemplates2_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run2.Click, Menu_Combinator_Run2.Click
+    Private Sub Menu_Combinator_Run2_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run2.Click, Menu_Combinator_Run2.Click
         Templaterisation(2)
     End Sub
 
-    Private Sub ToolStripMenuTemplates3_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run3.Click, Menu_Combinator_Run3.Click
+    Private Sub Menu_Combinator_Run3_Click(sender As Object, e As EventArgs) Handles ImgMenu_Combinator_Run3.Click, Menu_Combinator_Run3.Click
         Templaterisation(3)
     End Sub
 
-    Private Sub ToolStripMenuTemplates4_Click(sender As Object, e As EventArgs) Handles Menu_Combinator_Run4.Click, ImgMenu_Combinator_Run4.Click
+    Private Sub Menu_Combinator_Run4_Click(sender As Object, e As EventArgs) Handles Menu_Combinator_Run4.Click, ImgMenu_Combinator_Run4.Click
         Templaterisation(4)
     End Sub
 
-    Private Sub ToolStripMenuHelpAbout_Click(sender As Object, e As EventArgs) Handles Menu_Help_About.Click
+    Private Sub Menu_Help_About_Click(sender As Object, e As EventArgs) Handles Menu_Help_About.Click
         FormAbout.Show()
     End Sub
 
