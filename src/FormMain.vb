@@ -58,7 +58,7 @@ Partial Public Class FormMain
         Dim blackliststring, template_part_word As String
         Dim source_sentence, source_blacklist_parts As String()
         Dim source_blackliststring As String
-        Dim Counter1, Counter2 As Long
+        Dim templates_done, sentences_done As Long
         Dim template_found As Boolean
         Dim temp_result_string(-1) As String
         ' A Комбинатор click that DoEvents handles while a run goes on is ignored: this run would
@@ -158,16 +158,16 @@ Partial Public Class FormMain
                             End If
                         End If
                     End If
-                    Counter1 = Counter1 + 1
-                    ToolStripProgressBar.Value = Counter2 * templates.Count + Counter1
+                    templates_done = templates_done + 1
+                    ToolStripProgressBar.Value = sentences_done * templates.Count + templates_done
                     ' Lets the window repaint and handle input between templates, so menu clicks
                     ' can be processed while this loop runs.
                     Application.DoEvents()
                 Next
             End If
-            Counter2 = Counter2 + 1
-            Counter1 = 0
-            ToolStripProgressBar.Value = Counter2 * templates.Count + Counter1
+            sentences_done = sentences_done + 1
+            templates_done = 0
+            ToolStripProgressBar.Value = sentences_done * templates.Count + templates_done
             Application.DoEvents()
         Next
         ' Replaces whatever the result list held before.
