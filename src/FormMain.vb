@@ -53,13 +53,13 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub Templaterisation(SplitType As Integer)
         Dim source_sentence_word, template_sentence, template_full As String
-        Dim blacklist_found As Boolean
+        Dim source_blacklist_found As Boolean
         Dim templates, blacklist_parts As String()
         Dim blackliststring, template_part_word As String
         Dim source_sentence, source_blacklist_parts As String()
         Dim source_blackliststring As String
         Dim templates_done, sentences_done As Long
-        Dim template_found As Boolean
+        Dim template_blacklist_found As Boolean
         Dim temp_result_string(-1) As String
         ' A Комбинатор click that DoEvents handles while a run goes on is ignored: this run would
         ' overwrite the nested run's result when it ends.
@@ -97,7 +97,7 @@ Partial Public Class FormMain
                     ' Template lines starting with "//" or "'" are comments and are skipped.
                     If template_sentence <> "" And Mid(template_sentence, 1, 2) <> "//" And Mid(template_sentence, 1, 1) <> "'" Then
                         blackliststring = ""
-                        template_found = False
+                        template_blacklist_found = False
                         'если в шаблоне есть блеклист отделяем его, основной массив шаблонов превращается в основную часть шаблона
                         If InStr(template_sentence, " - ") <> 0 Then
                             blackliststring = Mid(template_sentence, InStr(template_sentence, " - ") + 3)
@@ -106,13 +106,13 @@ Partial Public Class FormMain
                             ' If any word in the template's own blacklist matches the source
                             ' phrase, this template is skipped for that phrase, e.g. "buy * -
                             ' cheap" skips "cheap shoes".
-                            template_found = Array.Exists(blacklist_parts, Function(x) Templaterisation_comparison(source_sentence_word, x))
+                            template_blacklist_found = Array.Exists(blacklist_parts, Function(x) Templaterisation_comparison(source_sentence_word, x))
                         End If
-                        blacklist_found = False
+                        source_blacklist_found = False
                         ' If any word in the source's blacklist matches the template's main part,
                         ' the template is skipped for that phrase.
-                        If source_blackliststring <> "" Then blacklist_found = Array.Exists(source_blacklist_parts, Function(x) Templaterisation_comparison(template_sentence, x))
-                        If template_found = False And blacklist_found = False Then
+                        If source_blackliststring <> "" Then source_blacklist_found = Array.Exists(source_blacklist_parts, Function(x) Templaterisation_comparison(template_sentence, x))
+                        If template_blacklist_found = False And source_blacklist_found = False Then
                             ' Every "*" becomes the source phrase ("buy *" + "shoes" gives "buy
                             ' shoes"); without "*" the template is appended after a space ("shoes
                             ' online").
@@ -133,7 +133,7 @@ Partial Public Class FormMain
                                         template_part_word = Trim(templates(template_part_loop))
                                         If template_part_word <> "" And Mid(template_part_word, 1, 2) <> "//" And Mid(template_part_word, 1, 1) <> "'" Then
                                             blackliststring = ""
-                                            template_found = False
+                                            template_blacklist_found = False
                                             'если в части шаблона есть блеклист отделяем его, основной массив шаблонов превращается в основную часть шаблона
                                             If InStr(template_part_word, " - ") <> 0 Then
                                                 blackliststring = Mid(template_part_word, InStr(template_part_word, " - ") + 3)
@@ -141,10 +141,10 @@ Partial Public Class FormMain
                                                 template_part_word = Mid(template_part_word, 1, InStr(template_part_word, " - ") - 1)
                                                 ' A chained template's blacklist is checked against
                                                 ' the combined phrase, not the bare source phrase.
-                                                template_found = Array.Exists(blacklist_parts, Function(x) Templaterisation_comparison(template_full, x))
+                                                template_blacklist_found = Array.Exists(blacklist_parts, Function(x) Templaterisation_comparison(template_full, x))
                                             End If
 
-                                            If template_found = False And blacklist_found = False Then
+                                            If template_blacklist_found = False And source_blacklist_found = False Then
                                                 ReDim Preserve temp_result_string(temp_result_string.Count)
                                                 If InStr(template_part_word, "*") <> 0 Then
                                                     temp_result_string(temp_result_string.Count - 1) = Replace(template_part_word, "*", template_full)
